@@ -113,7 +113,7 @@ Partial Class AboutBox1
         Me.Name = "AboutBox1"
         Me.Padding = New System.Windows.Forms.Padding(9)
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "AboutBox1"
         Me.TableLayoutPanel.ResumeLayout(False)
         Me.ResumeLayout(False)
