@@ -2,7 +2,7 @@ Public NotInheritable Class SplashScreen1
 
     ''' <summary>
     ''' The design-time Version text is consumed as a format string, so this only formats correctly
-    ''' once per instance. Version 1.2 shows as "Version 1.02".
+    ''' once per instance.
     ''' </summary>
     Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set up the dialog text at runtime according to the application's assembly information.  

@@ -25,7 +25,7 @@ Public Class StartTests
             Dim version As Version = program.GetName().Version
             Dim copyright As Reflection.AssemblyCopyrightAttribute = CType(Attribute.GetCustomAttribute(program, GetType(Reflection.AssemblyCopyrightAttribute)), Reflection.AssemblyCopyrightAttribute)
             Assert.Equal("Daily Log", splash.ApplicationTitle.Text)
-            Assert.Equal(String.Format("Version {0}.{1:00}", version.Major, version.Minor), splash.Version.Text)
+            Assert.Equal("Version " & version.Major & "." & version.Minor, splash.Version.Text)
             Assert.Equal(copyright.Copyright, splash.Copyright.Text)
             Assert.NotEqual("", splash.Copyright.Text)
         Finally
