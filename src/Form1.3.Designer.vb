@@ -24,13 +24,13 @@ Partial Class Form1
         Me.Label34.Size = New System.Drawing.Size(44, 13)
         Me.Label34.TabIndex = 60
         Me.Label34.Text = "Reports"
-        Me.tedCounty.FormattingEnabled = True
-        Me.tedCounty.Items.AddRange(New Object() {"0", ".5", "1", "1.5", "2", "2.5", "3", "3.5", "4", "4.5", "5", "5.5", "6", "6.5", "7", "7.5", "8", "8.5", "9", "9.5", "10", "10.5", "11", "11.5", "12", "12.5", "13", "13.5", "14", "14.5", "15"})
-        Me.tedCounty.Location = New System.Drawing.Point(643, 643)
-        Me.tedCounty.MaxDropDownItems = 20
-        Me.tedCounty.Name = "tedCounty"
-        Me.tedCounty.Size = New System.Drawing.Size(43, 21)
-        Me.tedCounty.TabIndex = 62
+        Me.NonObligatedCounty.FormattingEnabled = True
+        Me.NonObligatedCounty.Items.AddRange(New Object() {"0", ".5", "1", "1.5", "2", "2.5", "3", "3.5", "4", "4.5", "5", "5.5", "6", "6.5", "7", "7.5", "8", "8.5", "9", "9.5", "10", "10.5", "11", "11.5", "12", "12.5", "13", "13.5", "14", "14.5", "15"})
+        Me.NonObligatedCounty.Location = New System.Drawing.Point(643, 643)
+        Me.NonObligatedCounty.MaxDropDownItems = 20
+        Me.NonObligatedCounty.Name = "NonObligatedCounty"
+        Me.NonObligatedCounty.Size = New System.Drawing.Size(43, 21)
+        Me.NonObligatedCounty.TabIndex = 62
         Me.NonObligatedCity.FormattingEnabled = True
         Me.NonObligatedCity.Items.AddRange(New Object() {"0", ".5", "1", "1.5", "2", "2.5", "3", "3.5", "4", "4.5", "5", "5.5", "6", "6.5", "7", "7.5", "8", "8.5", "9", "9.5", "10", "10.5", "11", "11.5", "12", "12.5", "13", "13.5", "14", "14.5", "15"})
         Me.NonObligatedCity.Location = New System.Drawing.Point(600, 643)
@@ -113,7 +113,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label35)
         Me.Controls.Add(Me.CountyDistrict)
         Me.Controls.Add(Me.CityDistrict)
-        Me.Controls.Add(Me.tedCounty)
+        Me.Controls.Add(Me.NonObligatedCounty)
         Me.Controls.Add(Me.NonObligatedCity)
         Me.Controls.Add(Me.Label34)
         Me.Controls.Add(Me.Label33)

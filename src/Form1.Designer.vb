@@ -129,7 +129,7 @@ Partial Class Form1
         Me.Label32 = New System.Windows.Forms.Label()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label34 = New System.Windows.Forms.Label()
-        Me.tedCounty = New System.Windows.Forms.ComboBox()
+        Me.NonObligatedCounty = New System.Windows.Forms.ComboBox()
         Me.NonObligatedCity = New System.Windows.Forms.ComboBox()
         Me.CountyDistrict = New System.Windows.Forms.ComboBox()
         Me.CityDistrict = New System.Windows.Forms.ComboBox()
@@ -688,7 +688,7 @@ Partial Class Form1
     Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label34 As System.Windows.Forms.Label
-    Friend WithEvents tedCounty As System.Windows.Forms.ComboBox
+    Friend WithEvents NonObligatedCounty As System.Windows.Forms.ComboBox
     Friend WithEvents NonObligatedCity As System.Windows.Forms.ComboBox
     Friend WithEvents CountyDistrict As System.Windows.Forms.ComboBox
     Friend WithEvents CityDistrict As System.Windows.Forms.ComboBox
