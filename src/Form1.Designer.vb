@@ -564,8 +564,8 @@ Partial Class Form1
         Me.FuelLog.Size = New System.Drawing.Size(882, 372)
         Me.FuelLog.TabIndex = 1
         Me.FuelLog.Text = "Fuel Log"
-        Me.InitializeComponentPart13()
-        Me.InitializeComponentPart14()
+        Me.InitializeMenusAndTallies()
+        Me.InitializeTalliesAndForm()
 
     End Sub
 
